@@ -10,11 +10,14 @@ Public Class Form1
     ''' earlier file.
     ''' </summary>
     Private Sub btn_generar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_generar.Click
+        ' The user's Documents folder, where a user without administrator rights may write,
+        ' unlike the drive root.
+        Dim ruta As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Plantilla.html")
         obj = CreateObject("Scripting.FileSystemObject")
         ' The True argument overwrites an existing file. With no third argument the file is
         ' written in the ANSI code page, which the charset declared below has to match for
         ' accented letters in the fixed text.
-        archivo = obj.CreateTextFile("C:\Plantilla.html", True)
+        archivo = obj.CreateTextFile(ruta, True)
 
         archivo.writeline("<!DOCTYPE HTML PUBLIC " + quote + "-//W3C//DTD HTML 4.01 Transitional//EN" + quote + ">")
         archivo.writeline("<html>")
@@ -116,7 +119,7 @@ Public Class Form1
         archivo.writeline("</html>")
         ' MsgBox is modal, so Close on the next line runs only after the user dismisses the
         ' message.
-        MsgBox(" FICHERO CREADO ")
+        MsgBox(" FICHERO CREADO " & ruta)
         archivo.close()
 
     End Sub

@@ -3,6 +3,9 @@
 
 Public Class PlantillaTests
 
+    'Where the program writes the file: the user's Documents folder, the home folder under Mono.
+    Private ReadOnly plantilla As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Plantilla.html")
+
     'Starts the program through its entry point, as mono does, and closes the window it opens.
     <Fact>
     Public Sub ArrancarAbreForm1()
@@ -26,7 +29,7 @@ Public Class PlantillaTests
     'Fills the form, presses "Generar Plantilla" twice and reads the file each click leaves.
     <Fact>
     Public Sub GenerarEscribePlantilla()
-        IO.File.Delete("C:\Plantilla.html")
+        IO.File.Delete(plantilla)
         Using form As New WindowsApplication1.Form1
             form.Show()
             Dim html As String = Generar(form, "Ana López", "Recepción", "910000001", "910000002", "ana@example.org", "Centro Norte", "Calle Mayor 1", "28001 Madrid")
@@ -65,6 +68,6 @@ Public Class PlantillaTests
             aviso.Start()
             CType(form.Controls("btn_generar"), Button).PerformClick()
         End Using
-        Return String.Join(vbLf, IO.File.ReadAllLines("C:\Plantilla.html", Text.Encoding.GetEncoding(28591))) & vbLf
+        Return String.Join(vbLf, IO.File.ReadAllLines(plantilla, Text.Encoding.GetEncoding(28591))) & vbLf
     End Function
 End Class
