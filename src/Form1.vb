@@ -44,14 +44,16 @@ Public Class Form1
 
         archivo.writeline("<tr>")
         archivo.writeline("<td>")
+        ' The images are in the generadorFirma folder of the folder the program runs from, given
+        ' as absolute file URLs so that they resolve wherever the signature is used.
         archivo.writeline("	<img alt=" + quote + "logo" + quote)
-        archivo.writeline("		src=" + quote + "file:///.\generadorFirma\logomini.jpg" + quote)
+        archivo.writeline("		src=" + quote + New Uri(IO.Path.GetFullPath(IO.Path.Combine("generadorFirma", "logomini.jpg"))).AbsoluteUri + quote)
         archivo.writeline("		height=" + quote + "37" + quote)
         archivo.writeline("		width=" + quote + "141" + quote + "/>")
         archivo.writeline("</td>")
         archivo.writeline("<td>")
         archivo.writeline("	<img alt=" + quote + "calidad" + quote)
-        archivo.writeline("		src=" + quote + "file:///.\generadorFirma\ellero.png" + quote)
+        archivo.writeline("		src=" + quote + New Uri(IO.Path.GetFullPath(IO.Path.Combine("generadorFirma", "ellero.png"))).AbsoluteUri + quote)
         archivo.writeline("		align=" + quote + "right" + quote)
         archivo.writeline("		height=" + quote + "47" + quote)
         archivo.writeline("		width=" + quote + "108" + quote + "/>")

@@ -40,6 +40,10 @@ Public Class PlantillaTests
             Assert.Contains("e-mail: ana@example.org" & vbLf, html)
             Assert.Contains("(Calle Mayor 1 28001 Madrid), como Responsable", html)
             Assert.Contains("su dirección de correo electrónico", html)
+            For Each imagen As String In {"logomini.jpg", "ellero.png"}
+                Dim src As String = Text.RegularExpressions.Regex.Match(html, "src=""([^""]*" & imagen & ")""").Groups(1).Value
+                Assert.Equal(IO.Path.GetFullPath(IO.Path.Combine("generadorFirma", imagen)), New Uri(src).LocalPath)
+            Next
 
             html = Generar(form, "Luis Gil", "Monitor", "930000003", "", "luis@example.org", "Centro Sur", "Avenida 2", "08001 Barcelona")
             Assert.DoesNotContain("Ana López", html)
