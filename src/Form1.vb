@@ -67,14 +67,14 @@ Public Class Form1
         archivo.writeline("		<div")
         archivo.writeline("			class=" + quote + "nombre" + quote)
         archivo.writeline("			style=" + quote + "font-size: 10pt; font-family: Arial; color: orange; margin-bottom: 10px;" + quote + ">")
-        ' The text goes into the file exactly as typed. An empty field still writes its div, which
-        ' leaves an empty styled line.
-        archivo.writeline("			" & txt_nombre.Text)
+        ' The text is HTML-encoded, so that &, < and > show as typed. An empty field still writes
+        ' its div, which leaves an empty styled line.
+        archivo.writeline("			" & Net.WebUtility.HtmlEncode(txt_nombre.Text))
         archivo.writeline("		</div>")
         archivo.writeline("		<div")
         archivo.writeline("			class=" + quote + "puesto" + quote)
         archivo.writeline("			style=" + quote + "font-size: 8.5pt; font-family: Arial; color: gray; margin-bottom: 10px;" + quote + ">")
-        archivo.writeline("			" & txt_puesto.Text)
+        archivo.writeline("			" & Net.WebUtility.HtmlEncode(txt_puesto.Text))
         archivo.writeline("		</div>")
 
         archivo.writeline("<hr size=" + quote + "2" + quote + "width=" + quote + "100%" + quote + "/>")
@@ -87,17 +87,17 @@ Public Class Form1
         archivo.writeline("<tbody>")
         archivo.writeline("<tr>")
         archivo.writeline("<td valign=" + quote + "top" + quote + ">")
-        archivo.writeline("<strong>" & txt_centro.Text & "</strong><br/>")
-        archivo.writeline(txt_direccion.Text + "<br/>")
-        archivo.writeline(txt_ciudad.Text)
+        archivo.writeline("<strong>" & Net.WebUtility.HtmlEncode(txt_centro.Text) & "</strong><br/>")
+        archivo.writeline(Net.WebUtility.HtmlEncode(txt_direccion.Text) + "<br/>")
+        archivo.writeline(Net.WebUtility.HtmlEncode(txt_ciudad.Text))
         archivo.writeline("</td>")
         archivo.writeline("<td valign=" + quote + "top" + quote + ">")
-        archivo.writeline("T.: " & txt_telefono.Text)
+        archivo.writeline("T.: " & Net.WebUtility.HtmlEncode(txt_telefono.Text))
         ' The "F.:" label is written even when the fax field is empty.
-        archivo.writeline("<br>F.: " & txt_fax.Text)
+        archivo.writeline("<br>F.: " & Net.WebUtility.HtmlEncode(txt_fax.Text))
         archivo.writeline("</td>")
         archivo.writeline("<td valign=" + quote + "top" + quote + ">")
-        archivo.writeline("e-mail: " & txt_email.Text)
+        archivo.writeline("e-mail: " & Net.WebUtility.HtmlEncode(txt_email.Text))
         archivo.writeline("<br>web :<a href=" + quote + "http://www.gimnasio-ejemplo.example" + quote + ">")
         archivo.writeline("www.gimnasio-ejemplo.example</a>")
         archivo.writeline("</td>")
@@ -108,7 +108,7 @@ Public Class Form1
         archivo.writeline("<p style=" + quote + "margin-bottom: 0cm; font-size: 8pt; color: grey; font-family: Arial;" + quote + ">")
         ' Address and city are repeated here. For example, "Calle Mayor 1" and "28001 Madrid" give
         ' "(Calle Mayor 1 28001 Madrid)".
-        archivo.writeline("<strong>MELNEREL S.L.</strong>(" & txt_direccion.Text & " " & txt_ciudad.Text & "), como Responsable del fichero, le informa que su dirección de correo electrónico, así como el resto de los datos de carácter personal que nos facilite, serán objeto de tratamiento automatizado en nuestros ficheros, con la finalidad de gestionar la agenda de contactos de nuestra empresa. Vd. podrá en cualquier momento ejercer sus derechos fundamentales en los términos establecidos en la Ley Orgánica de Protección de Datos de Carácter Personal (LOPD. 15/1999), También le notificamos que la información incluida en este e-mail es Confidencial, siendo para uso exclusivo del destinatario arriba mencionado. Si usted lee este mensaje y no es el destinatario indicado, le informamos que está totalmente prohibida cualquier utilización, divulgación, distribución y/o reproducción de esta comunicación sin autorización expresa en virtud de la legislación vigente.  Si ha recibido este mensaje por error, le rogamos nos lo notifique inmediatamente por esta misma vía y proceda a su eliminación. ")
+        archivo.writeline("<strong>MELNEREL S.L.</strong>(" & Net.WebUtility.HtmlEncode(txt_direccion.Text) & " " & Net.WebUtility.HtmlEncode(txt_ciudad.Text) & "), como Responsable del fichero, le informa que su dirección de correo electrónico, así como el resto de los datos de carácter personal que nos facilite, serán objeto de tratamiento automatizado en nuestros ficheros, con la finalidad de gestionar la agenda de contactos de nuestra empresa. Vd. podrá en cualquier momento ejercer sus derechos fundamentales en los términos establecidos en la Ley Orgánica de Protección de Datos de Carácter Personal (LOPD. 15/1999), También le notificamos que la información incluida en este e-mail es Confidencial, siendo para uso exclusivo del destinatario arriba mencionado. Si usted lee este mensaje y no es el destinatario indicado, le informamos que está totalmente prohibida cualquier utilización, divulgación, distribución y/o reproducción de esta comunicación sin autorización expresa en virtud de la legislación vigente.  Si ha recibido este mensaje por error, le rogamos nos lo notifique inmediatamente por esta misma vía y proceda a su eliminación. ")
         archivo.writeline("</p>")
 
         archivo.writeline("<p style=" + quote + "font-size: 8.5pt; font-family: Arial; color: green; " + quote + "align=" + quote + "center" + quote + "> ")

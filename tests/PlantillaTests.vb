@@ -33,8 +33,8 @@ Public Class PlantillaTests
         Using form As New WindowsApplication1.Form1
             form.Show()
             Dim html As String = Generar(form, "Ana López", "Recepción", "910000001", "910000002", "ana@example.org", "Centro Norte", "Calle Mayor 1", "28001 Madrid")
-            Assert.Contains("color: orange; margin-bottom: 10px;"">" & vbLf & "			Ana López" & vbLf, html)
-            Assert.Contains("color: gray; margin-bottom: 10px;"">" & vbLf & "			Recepción" & vbLf, html)
+            Assert.Contains("color: orange; margin-bottom: 10px;"">" & vbLf & "			Ana L&#243;pez" & vbLf, html)
+            Assert.Contains("color: gray; margin-bottom: 10px;"">" & vbLf & "			Recepci&#243;n" & vbLf, html)
             Assert.Contains("<strong>Centro Norte</strong><br/>" & vbLf & "Calle Mayor 1<br/>" & vbLf & "28001 Madrid" & vbLf, html)
             Assert.Contains("T.: 910000001" & vbLf & "<br>F.: 910000002" & vbLf, html)
             Assert.Contains("e-mail: ana@example.org" & vbLf, html)
@@ -46,7 +46,7 @@ Public Class PlantillaTests
             Next
 
             html = Generar(form, "Luis Gil", "Monitor", "930000003", "", "luis@example.org", "Centro Sur", "Avenida 2", "08001 Barcelona")
-            Assert.DoesNotContain("Ana López", html)
+            Assert.DoesNotContain("Ana L&#243;pez", html)
             Assert.Contains("T.: 930000003" & vbLf & "<br>F.: " & vbLf, html)
             Assert.Contains("(Avenida 2 08001 Barcelona), como Responsable", html)
         End Using
