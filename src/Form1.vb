@@ -1,5 +1,5 @@
 Public Class Form1
-    Dim obj
+    Dim fso
     Dim archivo
     ''' <summary>
     ''' Wraps attribute values, so "cellpadding=" + quote + "2" + quote writes cellpadding="2".
@@ -13,11 +13,11 @@ Public Class Form1
         ' The user's Documents folder, where a user without administrator rights may write,
         ' unlike the drive root.
         Dim ruta As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Plantilla.html")
-        obj = CreateObject("Scripting.FileSystemObject")
+        fso = CreateObject("Scripting.FileSystemObject")
         ' The True argument overwrites an existing file. With no third argument the file is
         ' written in the ANSI code page, which the charset declared below has to match for
         ' accented letters in the fixed text.
-        archivo = obj.CreateTextFile(ruta, True)
+        archivo = fso.CreateTextFile(ruta, True)
 
         archivo.writeline("<!DOCTYPE HTML PUBLIC " + quote + "-//W3C//DTD HTML 4.01 Transitional//EN" + quote + ">")
         archivo.writeline("<html>")
